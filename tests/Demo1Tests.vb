@@ -18,17 +18,17 @@ Public Class Demo1Tests
     <Fact>
     Public Sub EachOnOffButtonWritesItsRowsCoil()
         Dim written As New StringWriter
-        Dim console As TextWriter = System.Console.Out
+        Dim standardOutput As TextWriter = Console.Out
         Using form As New Demo1
             form.Show()
-            System.Console.SetOut(written)
+            Console.SetOut(written)
             Try
                 For Each button In {form.Button1, form.Button2, form.Button3, form.Button4,
                                     form.Button5, form.Button6, form.Button7, form.Button8}
                     button.PerformClick()
                 Next
             Finally
-                System.Console.SetOut(console)
+                Console.SetOut(standardOutput)
             End Try
         End Using
         Assert.Equal({"Coil 1 = 1", "Coil 1 = 0", "Coil 2 = 1", "Coil 2 = 0",
