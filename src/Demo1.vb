@@ -26,35 +26,35 @@ Partial Public Class Demo1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The coil number must match the Modbus No. box on the same row. The value is 1 for On and
         ' 0 for Off.
-        Quicker.UserShare.UserSetCoil(Convert.ToUInt16(1), CByte(1))
+        Quicker.UserShare.UserSetCoil(1, 1)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Quicker.UserShare.UserSetCoil(Convert.ToUInt16(1), CByte(0))
+        Quicker.UserShare.UserSetCoil(1, 0)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Quicker.UserShare.UserSetCoil(Convert.ToUInt16(2), CByte(1))
+        Quicker.UserShare.UserSetCoil(2, 1)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Quicker.UserShare.UserSetCoil(Convert.ToUInt16(2), CByte(0))
+        Quicker.UserShare.UserSetCoil(2, 0)
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Quicker.UserShare.UserSetCoil(Convert.ToUInt16(3), CByte(1))
+        Quicker.UserShare.UserSetCoil(3, 1)
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Quicker.UserShare.UserSetCoil(Convert.ToUInt16(3), CByte(0))
+        Quicker.UserShare.UserSetCoil(3, 0)
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Quicker.UserShare.UserSetCoil(Convert.ToUInt16(4), CByte(1))
+        Quicker.UserShare.UserSetCoil(4, 1)
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Quicker.UserShare.UserSetCoil(Convert.ToUInt16(4), CByte(0))
+        Quicker.UserShare.UserSetCoil(4, 0)
     End Sub
 
 End Class
